@@ -1,0 +1,55 @@
+Partial Class Procedura_guidata
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBoxOut3Type As System.Windows.Forms.ComboBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxOut2Type As System.Windows.Forms.ComboBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxFineScalaUnitaMisura1 As System.Windows.Forms.TextBox
+    Friend WithEvents FineScalaOut1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxInizioScalaUnitaMisura1 As System.Windows.Forms.TextBox
+    Friend WithEvents DratefenGroupBoxCondErrore As EasyZ3AO.DratefenGroupBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownTimeoutComunicazione As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownSafety_val3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownSafety_val2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownOut1Val As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBoxOutValue1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ButtonScriviOut1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxUscita2 As EasyZ3AO.DratefenGroupBox
+    Friend WithEvents ButtonScriviOut2 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxOutValue2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownOut2Val As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBoxOut2Type As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxModbusDelayResponse As System.Windows.Forms.ComboBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Btn_InviaCfg As System.Windows.Forms.Button
+    Friend WithEvents Safety_val2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents btnCancelConfigura As System.Windows.Forms.Button
+    Friend WithEvents btnOKConfigura As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxUscita3 As EasyZ3AO.DratefenGroupBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ButtonScriviOut3 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxOutValue3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownOut3Val As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBoxOut3Type As System.Windows.Forms.TextBox
+End Class
