@@ -62,8 +62,6 @@ Partial Public Class Procedura_guidata
     Private ra_newAddr As Boolean = True
     Private offline As Boolean = False
 
-    Private TabPage10 As New DratefenTabPage
-
     ' Percorso completo del file INI
     Private Shared inifile As String
     Private Shared cult As String
