@@ -1,0 +1,82 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The wizard as the program opens it, shown and pumped on the test's thread. Its modal messages
+''' are answered with Answer and their texts kept in Messages.
+''' </summary>
+Friend Class Wizard
+    Implements IDisposable
+
+    Public ReadOnly Form As New Procedura_guidata()
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Private WithEvents closer As New Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New()
+        closer.Start()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
+        For Each m As frmVisualizzaMessaggio In Application.OpenForms.OfType(Of frmVisualizzaMessaggio)().ToList()
+            If m.Visible AndAlso m.DialogResult = DialogResult.None Then
+                Messages.Add(m.txtMessaggio.Text)
+                m.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' True when the page shown is the one of that state.
+    ''' </summary>
+    Public Function PageIs(ByVal stato As Integer) As Boolean
+        Return Form.TabControl1.TabPages(0) Is Form.tabs(stato)
+    End Function
+
+    Public Sub Click(ByVal b As Control)
+        DirectCast(b, Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Pumps the window's messages until the condition holds; fails after the time given.
+    ''' </summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 60)
+        Dim limit As Date = Now.AddSeconds(seconds)
+        While Not condition()
+            If Now > limit Then Throw New TimeoutException("Page shown: " & Form.TabControl1.TabPages(0).Name & "; messages: " & String.Join(" | ", Messages))
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answer = DialogResult.OK
+        Form.Close()
+        Form.Dispose()
+        closer.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a test body on a thread of its own in a single-threaded apartment, as a Windows Forms
+    ''' program runs.
+    ''' </summary>
+    Public Shared Sub Run(ByVal body As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    body()
+                                Catch ex As Exception
+                                    failure = ExceptionDispatchInfo.Capture(ex)
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+End Class
