@@ -279,7 +279,7 @@ Partial Public Class Procedura_guidata
             If cmbModbusParity.SelectedIndex = 0 Then
                 p = Parity.None
             Else
-                If cmbModbusParity.SelectedIndex = 1 Then
+                If cmbModbusParity.SelectedIndex = 2 Then
                     p = Parity.Even
                 Else
                     p = Parity.Odd
@@ -300,7 +300,7 @@ Partial Public Class Procedura_guidata
             Dim show As Boolean = True
 
             'Salvo sul dispositivo una marea di roba per vedere le quattro cose che mi servono per la configurazione
-            If mRtu.Write_Single_Register(8, 51904).Length = 0 Then sendModbusError(Nothing, show) : Return False
+            If mRtu.Write_Single_Register(8, 51904).Length = 0 Then rcvModbusError(Nothing) : Return False
 
             'tipologia out (corrente o tensione)
             reply = mRtu.Read_Holding_Registers(9, 1)

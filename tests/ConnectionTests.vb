@@ -57,29 +57,16 @@ Public Class ConnectionTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Chooses the port and address on the manual connection page, as a user does, and presses
-    ''' Next.
-    ''' </summary>
-    Private Shared Sub ConnectManually(ByVal w As Wizard, ByVal address As Integer)
-        w.WaitFor(Function() w.Form.cmbModbusCom.Items.Count > 0)
-        w.Form.cmbModbusCom.SelectedIndex = 0
-        w.Form.numModbusAddr.Value = address
-        w.Click(w.Form.btnAvanti)
-    End Sub
-
     <Fact>
     Public Sub ManualConnectionConnectsOnlyWithTheModulesSettings()
         Using d As New Device("7")
             Wizard.Run(Sub()
                            Using w As New Wizard()
-                               ToConnectPage(w)
-                               w.Click(w.Form.btnRicercaMan)
-                               Assert.True(w.PageIs(11))
-                               ConnectManually(w, 8)
+                               w.ToManualConnection()
+                               w.ConnectManually(8)
                                Assert.Equal({R.NonConnessoaZSG}, w.Messages)
                                Assert.True(w.PageIs(11))
-                               ConnectManually(w, 7)
+                               w.ConnectManually(7)
                                Assert.True(w.PageIs(7))
                                Assert.StartsWith(R.ConnessoaZSG & " : " & Device.Port & " Addr : 7 Baud : 19200 ", w.Messages(1))
                                Assert.Equal(R.StConnesso & "800", w.Form.txtStato.Text)
@@ -93,9 +80,8 @@ Public Class ConnectionTests
         Using d As New Device("1", "10=761")
             Wizard.Run(Sub()
                            Using w As New Wizard()
-                               ToConnectPage(w)
-                               w.Click(w.Form.btnRicercaMan)
-                               ConnectManually(w, 1)
+                               w.ToManualConnection()
+                               w.ConnectManually(1)
                                Assert.Equal({R.FwError}, w.Messages)
                                Assert.True(w.PageIs(11))
                                Assert.Equal(R.StNonConnesso, w.Form.txtStato.Text)
@@ -108,9 +94,7 @@ Public Class ConnectionTests
     Public Sub OfflineShowsTheMenuWithTheDeviceButtonsOff()
         Wizard.Run(Sub()
                        Using w As New Wizard()
-                           ToConnectPage(w)
-                           w.Click(w.Form.btnOffline)
-                           Assert.True(w.PageIs(7))
+                           w.Offline()
                            Assert.False(w.Form.btnTestCfg.Enabled)
                            Assert.False(w.Form.btnLoadStrum.Enabled)
                            Assert.False(w.Form.Btn_InviaCfg.Enabled)

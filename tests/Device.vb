@@ -44,6 +44,14 @@ Friend Class Device
         End Try
     End Function
 
+    ''' <summary>
+    ''' The settings of the line as the program left them (stty -a).
+    ''' </summary>
+    Public Function LineSettings() As String
+        Dim stty As Process = Process.Start(New ProcessStartInfo("stty", "-a -F " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Return stty.StandardOutput.ReadToEnd()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Process.Start("kill", socat.Id.ToString()).WaitForExit()
         socat.WaitForExit()

@@ -13,9 +13,15 @@ Friend Class Wizard
     Public ReadOnly Form As New Procedura_guidata()
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>
+    ''' The name typed into the file dialogs, which are then confirmed.
+    ''' </summary>
+    Public FileName As String
     Private WithEvents closer As New Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New()
+        ' The files that the program looks for next to its executable are in the test's folder.
+        Procedura_guidata.default_ini = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.z3ao")
         closer.Start()
         Form.Show()
         Application.DoEvents()
@@ -28,7 +34,57 @@ Friend Class Wizard
                 m.DialogResult = Answer
             End If
         Next
+        For Each d As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible).ToList()
+            d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+            d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+        Next
     End Sub
+
+    ''' <summary>
+    ''' From the welcome page to the menu, working offline.
+    ''' </summary>
+    Public Sub Offline()
+        Click(Form.btnAvanti)
+        Click(Form.btnOffline)
+        Assert.True(PageIs(7))
+    End Sub
+
+    ''' <summary>
+    ''' From the welcome page to the manual connection page.
+    ''' </summary>
+    Public Sub ToManualConnection()
+        Click(Form.btnAvanti)
+        Click(Form.btnRicercaMan)
+        Assert.True(PageIs(11))
+    End Sub
+
+    ''' <summary>
+    ''' Chooses the port and address on the manual connection page, as a user does, and presses
+    ''' Next.
+    ''' </summary>
+    Public Sub ConnectManually(ByVal address As Integer)
+        WaitFor(Function() Form.cmbModbusCom.Items.Count > 0)
+        Form.cmbModbusCom.SelectedIndex = 0
+        Form.numModbusAddr.Value = address
+        Click(Form.btnAvanti)
+    End Sub
+
+    ''' <summary>
+    ''' From the welcome page to the menu, connected to the stand-in at that address.
+    ''' </summary>
+    Public Sub Connect(ByVal address As Integer)
+        ToManualConnection()
+        ConnectManually(address)
+        Assert.True(PageIs(7))
+        Messages.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' The colour of a picture; each placeholder picture has one of its own.
+    ''' </summary>
+    Public Shared Function Colour(ByVal picture As Image) As Color
+        Return DirectCast(picture, Bitmap).GetPixel(0, 0)
+    End Function
 
     ''' <summary>
     ''' True when the page shown is the one of that state.

@@ -40,14 +40,12 @@ Public Class clsSeriale
     End Sub
 
     ''' <summary>
-    ''' Opens the port with the settings of the last Serial_Open.
+    ''' Opens the port with the settings of the last Serial_Open. A pseudo terminal refuses
+    ''' parity, which it has no use for, and takes the other settings.
     ''' </summary>
     Friend Sub Reopen()
         Serial_Close()
-        Dim stty As Process = Process.Start(New ProcessStartInfo("stty", "-F " & mPort & " " & mSettings) With {.UseShellExecute = False, .RedirectStandardError = True})
-        Dim err As String = stty.StandardError.ReadToEnd()
-        stty.WaitForExit()
-        If stty.ExitCode <> 0 Then Throw New IOException(err)
+        Process.Start(New ProcessStartInfo("stty", "-F " & mPort & " " & mSettings) With {.UseShellExecute = False, .RedirectStandardError = True}).WaitForExit()
         mStream = New FileStream(mPort, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
     End Sub
 
