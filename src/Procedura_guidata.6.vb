@@ -420,7 +420,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' Stops itself first so it acts as a one-shot, then resumes the test.
     ''' </summary>
-    Private Sub TimerPauseTest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerPauseTest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPauseTest.Tick
         TimerPauseTest.Stop()
         Timer4.Start()
     End Sub
