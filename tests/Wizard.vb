@@ -17,6 +17,10 @@ Friend Class Wizard
     ''' The name typed into the file dialogs, which are then confirmed.
     ''' </summary>
     Public FileName As String
+    ''' <summary>
+    ''' The culture chosen in the language dialog, which is then confirmed.
+    ''' </summary>
+    Public Language As String
     Private WithEvents closer As New Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New()
@@ -33,6 +37,10 @@ Friend Class Wizard
                 Messages.Add(m.txtMessaggio.Text)
                 m.DialogResult = Answer
             End If
+        Next
+        For Each l As frmSelezioneLinguaggio In Application.OpenForms.OfType(Of frmSelezioneLinguaggio)().Where(Function(f) f.Visible).ToList()
+            l.cmbLingua.SelectedItem = Globalization.CultureInfo.GetCultureInfo(Language).NativeName
+            l.btnOK.PerformClick()
         Next
         For Each d As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible).ToList()
             d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
@@ -112,7 +120,7 @@ Friend Class Wizard
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Answer = DialogResult.OK
-        Form.Close()
+        If Not Form.IsDisposed Then Form.Close()
         Form.Dispose()
         closer.Dispose()
     End Sub
