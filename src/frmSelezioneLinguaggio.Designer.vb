@@ -59,7 +59,7 @@ Partial Class frmSelezioneLinguaggio
         Me.MinimizeBox = False
         Me.Name = "frmSelezioneLinguaggio"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
