@@ -55,39 +55,34 @@ Public Class MenuTests
         For Each page In {0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 17}
             Assert.Contains("id=""p" & page & """", help)
         Next
-        Wizard.Run(Sub()
-                       Using w As New Wizard()
-                           w.Click(w.Form.btnHelp)
-                           w.Form.ToolStripMenuItem11.PerformClick()
-                           Assert.Empty(w.Messages)
-                       End Using
+        Wizard.Run(Sub(w)
+                       w.Click(w.Form.btnHelp)
+                       w.Form.ToolStripMenuItem11.PerformClick()
+                       Assert.Empty(w.Messages)
                    End Sub)
     End Sub
 
     <Fact>
     Public Sub ExitAsksForConfirmationAndCancelKeepsTheWindowOpen()
-        Wizard.Run(Sub()
-                       Using w As New Wizard() With {.Answer = DialogResult.Cancel}
-                           w.Form.ToolStripMenuItem8.PerformClick()
-                           Assert.Equal({R.FinePrg}, w.Messages)
-                           Assert.True(w.Form.Visible)
-                           w.Answer = DialogResult.OK
-                           w.Form.ToolStripMenuItem8.PerformClick()
-                           Assert.False(w.Form.Visible)
-                       End Using
+        Wizard.Run(Sub(w)
+                       w.Answer = DialogResult.Cancel
+                       w.Form.ToolStripMenuItem8.PerformClick()
+                       Assert.Equal({R.FinePrg}, w.Messages)
+                       Assert.True(w.Form.Visible)
+                       w.Answer = DialogResult.OK
+                       w.Form.ToolStripMenuItem8.PerformClick()
+                       Assert.False(w.Form.Visible)
                    End Sub)
     End Sub
 
     <Fact>
     Public Sub EasySetupInitLeavesTheFileMenuWhoseExitCloses()
-        Wizard.Run(Sub()
-                       Using w As New Wizard()
-                           w.Form.EasySetupInit()
-                           Assert.Equal({w.Form.FileToolStripMenuItem1}, w.Form.MenuStrip1.Items.Cast(Of ToolStripItem)())
-                           w.Form.ExitToolStripMenuItem.PerformClick()
-                           Assert.Equal({R.FinePrg}, w.Messages)
-                           Assert.False(w.Form.Visible)
-                       End Using
+        Wizard.Run(Sub(w)
+                       w.Form.EasySetupInit()
+                       Assert.Equal({w.Form.FileToolStripMenuItem1}, w.Form.MenuStrip1.Items.Cast(Of ToolStripItem)())
+                       w.Form.ExitToolStripMenuItem.PerformClick()
+                       Assert.Equal({R.FinePrg}, w.Messages)
+                       Assert.False(w.Form.Visible)
                    End Sub)
     End Sub
 

@@ -126,6 +126,17 @@ Friend Class Wizard
     End Sub
 
     ''' <summary>
+    ''' Runs a test body with the wizard open, as Run does.
+    ''' </summary>
+    Public Shared Sub Run(ByVal body As Action(Of Wizard))
+        Run(Sub()
+                Using w As New Wizard()
+                    body(w)
+                End Using
+            End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Runs a test body on a thread of its own in a single-threaded apartment, as a Windows Forms
     ''' program runs.
     ''' </summary>
