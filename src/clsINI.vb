@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' Reads and writes keys of an INI file: "[SECTION]" lines, each followed by its "KEY=value"
 ''' lines. Section and key names match without regard to case.

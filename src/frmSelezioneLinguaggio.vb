@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 ''' <summary>
 ''' A modal choice among the languages that the program ships. After OK, cult holds the chosen
 ''' culture name.
@@ -13,7 +11,7 @@ Public Class frmSelezioneLinguaggio
         InitializeComponent()
         Me.cult = cult
         For Each l As String In lingue
-            cmbLingua.Items.Add(CultureInfo.GetCultureInfo(l).NativeName)
+            cmbLingua.Items.Add(Globalization.CultureInfo.GetCultureInfo(l).NativeName)
         Next
         cmbLingua.SelectedIndex = Math.Max(0, Array.IndexOf(lingue, cult))
     End Sub

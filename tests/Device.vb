@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' The device stand-in behind /dev/ttyUSB0, started as the README starts it, with its command
 ''' line (address, then NUMBER=VALUE presets).

@@ -1,6 +1,3 @@
-Imports System.Threading
-Imports Controlli
-
 ''' <summary>
 ''' The rules of the Modbus master that every job rests on: the stand-in answers as a module does,
 ''' and a pseudo serial line whose far end the test plays gives the replies that it never sends.

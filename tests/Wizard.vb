@@ -1,6 +1,3 @@
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -141,12 +138,12 @@ Friend Class Wizard
     ''' program runs.
     ''' </summary>
     Public Shared Sub Run(ByVal body As Action)
-        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
         Dim t As New Thread(Sub()
                                 Try
                                     body()
                                 Catch ex As Exception
-                                    failure = ExceptionDispatchInfo.Capture(ex)
+                                    failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                                 End Try
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)

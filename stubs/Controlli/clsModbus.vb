@@ -1,7 +1,5 @@
 ' Stand-in for the Modbus RTU master of the maker's library "Controlli", which cannot be had
 ' here: only the members that the wizard calls.
-Imports System.Diagnostics
-Imports System.IO
 
 Public Class clsModbus
     Public Address As Integer = 1

@@ -2,9 +2,6 @@
 ' only the members that the wizard calls. Mono's SerialPort cannot open a pseudo terminal, so
 ' the line is set with stty and the port is opened as a file stream, which works on a real
 ' port as well.
-Imports System.Diagnostics
-Imports System.IO
-Imports System.IO.Ports
 
 Public Class clsSeriale
     Private mStream As FileStream
