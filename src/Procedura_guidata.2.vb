@@ -195,6 +195,7 @@ Partial Public Class Procedura_guidata
     Private Sub stato12()
     End Sub
     Private Sub stato14()
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         ' Timer4 is held during the blocking read so that ticks cannot queue up behind it.
         Timer4.Stop()
         GetPesoNoto()
@@ -397,7 +398,7 @@ Partial Public Class Procedura_guidata
             ' Register 0 is the identity check. The port is closed on every failure path, so the
             ' next probe starts from a closed port.
             reply = mRtu.Read_Holding_Registers(0, 1)
-            If (reply.Length = 1) AndAlso (CInt(reply(0) / 256) = 15) Then
+            If (reply.Length = 1) AndAlso (reply(0) \ 256 = 15) Then
                 Return True
             Else
                 mCom.Serial_Close()
@@ -440,6 +441,9 @@ Partial Public Class Procedura_guidata
                     mCom.Serial_Close()
                     Return True
                 End If
+            Else
+                mCom.Serial_Close()
+                Return False
             End If
 
         Catch ex As Exception

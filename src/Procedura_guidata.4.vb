@@ -390,9 +390,8 @@ Partial Public Class Procedura_guidata
             ReDim reply(1)
             reply = mRtu.Read_Holding_Registers(2, 1)
             If reply.Length = 0 Then rcvModbusError(Nothing) : Return False
-            ' The tenths are rounded away, half to even. Both 15 and 25 read back as 2.
-            reply(0) = CInt(reply(0) / 10)
-            NumericUpDownTimeoutComunicazione.Value = CDec(reply(0))
+            ' Register 2 holds the timeout in tenths, so 15 reads back as 1.5.
+            NumericUpDownTimeoutComunicazione.Value = CDec(reply(0) / 10)
 
             'Ritardo di risposta
             ReDim reply(1)
@@ -448,6 +447,7 @@ Partial Public Class Procedura_guidata
             ee = CDec(reply(2) / 100)
             NumericUpDownSafety_val3.Value = ee
 
+            mCom.Serial_Close()
             ' The success message is always shown here, unlike sendModbus, which shows it only
             ' when sh is set.
             visualizzaMsg(My.Resources.ReadOk)
@@ -561,16 +561,21 @@ Partial Public Class Procedura_guidata
                 btnAvanti.Enabled = False
                 btnIndietro.Enabled = False
                 nuovaTab()
+                Exit Sub
             End If
 
             pBarReading.Value = 0
 
-            If mCom.Serial_isOpen Then mCom.Serial_Close()
-
             Dim reply(1) As Integer
 
             reply = mRtu.Read_Holding_Registers(3, 1)
-            If reply.Length = 0 Then rcvModbusError(Nothing)
+            If reply.Length = 0 Then
+                ' Polling waits while the message is shown, so it is not shown again on each tick.
+                Timer4.Stop()
+                rcvModbusError(Nothing)
+                Timer4.Start()
+                Exit Sub
+            End If
 
             pBarReading.Value = 25
             'se il dispositivo si è resettato lo rileggo (situazione di sicurezza)
@@ -589,6 +594,13 @@ Partial Public Class Procedura_guidata
             ' This uses the same layout as receiveModbus. The branch labelled V reads registers
             ' 11–16 and the branch labelled mA reads registers 17–22.
             reply2 = mRtu.Read_Holding_Registers(11, 12)
+            If reply2.Length = 0 Then
+                ' Polling waits while the message is shown, so it is not shown again on each tick.
+                Timer4.Stop()
+                rcvModbusError(Nothing)
+                Timer4.Start()
+                Exit Sub
+            End If
             reply2(0) = Converti_Integer16_To_Integer(reply2(0))
             reply2(1) = Converti_Integer16_To_Integer(reply2(1))
             reply2(2) = Converti_Integer16_To_Integer(reply2(2))
@@ -601,7 +613,6 @@ Partial Public Class Procedura_guidata
             reply2(9) = Converti_Integer16_To_Integer(reply2(9))
             reply2(10) = Converti_Integer16_To_Integer(reply2(10))
             reply2(11) = Converti_Integer16_To_Integer(reply2(11))
-            If reply2.Length = 0 Then rcvModbusError(Nothing)
 
             pBarReading.Value = 50
             Dim reply_b(1) As Byte

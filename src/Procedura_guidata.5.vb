@@ -164,12 +164,13 @@ Partial Public Class Procedura_guidata
     Private Sub checkVersione()
         Dim ver As Version = Nothing
         Dim url As String = ""
+        Dim reader As Xml.XmlTextReader = Nothing
 
         Try
             Dim fname As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
             ' The name comes from the INI file and can be a local path or a URI. An empty or
             ' missing value makes the reader throw, and the user sees the update error message.
-            Dim reader As New Xml.XmlTextReader(fname)
+            reader = New Xml.XmlTextReader(fname)
             reader.DtdProcessing = Xml.DtdProcessing.Ignore
 
             reader.MoveToContent()
@@ -208,6 +209,7 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.versioneAggiornata)
             End If
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
         End Try
     End Sub
@@ -279,6 +281,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonGetTareRAM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         Timer4.Stop()
         GetTareRAM()
         Timer4.Start()
@@ -415,6 +418,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonResetContatori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         ' Timer4 stays stopped while the port is reopened and until the message has been shown, so
         ' its ticks cannot run during the exchange. It is restarted afterwards.
         Timer4.Stop()
@@ -426,6 +430,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         Timer4.Stop()
         GetFullScaleFLASH()
         visualizzaMsg(My.Resources.PesoCampioneAcquisito)
@@ -435,6 +440,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonGetTareFLASHUNKNOWN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         Timer4.Stop()
         GetTareFLASH()
         visualizzaMsg(My.Resources.TaraAcquisita)
@@ -444,6 +450,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonGetTareKnown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         Timer4.Stop()
         GetTareFLASH()
         visualizzaMsg(My.Resources.TaraAcquisita)
@@ -453,6 +460,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonGetKnown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         Timer4.Stop()
         GetFullScaleFLASH()
         visualizzaMsg(My.Resources.PesoCampioneAcquisito)
@@ -462,6 +470,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub ButtonSetKnown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+        If cmbModbusCom.SelectedIndex < 0 Then sendModbusError(Nothing, True) : Exit Sub
         ' The known value is written first and read back with GetPesoNoto only after the message,
         ' so the read sees the written registers.
         Timer4.Stop()

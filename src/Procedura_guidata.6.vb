@@ -138,21 +138,18 @@ Partial Public Class Procedura_guidata
                 btnAvanti.Enabled = False
                 btnIndietro.Enabled = False
                 nuovaTab()
+                Exit Sub
             End If
 
             'azzera la barra
             Me.pBarReading.Value = 0
-
-            'chiude la porta seriale se è aperta
-            If mCom.Serial_isOpen() Then
-                mCom.Serial_Close()
-            End If
 
             'blocca il reset 
             Dim WriteBits(1) As Integer
             WriteBits = mRtu.Read_Holding_Registers(3, 1)
             If WriteBits.Length = 0 Then
                 rcvModbusError(Nothing)
+                Exit Sub
             End If
 
             Dim buf(1) As Byte
@@ -161,6 +158,7 @@ Partial Public Class Procedura_guidata
             buf = mRtu.Write_Single_Register(3, WriteBits(0) Or &H1000)
             If buf.Length = 0 Then
                 sendModbusError(Nothing, True)
+                Exit Sub
             End If
 
             'ora possiamo avanzare anche a -1 che è la fine della procedura di test
@@ -175,6 +173,7 @@ Partial Public Class Procedura_guidata
             If mCom.Serial_isOpen() Then
                 mCom.Serial_Close()
             End If
+            visualizzaMsgErrore(My.Resources.SendErr, ex)
         End Try
     End Sub
 

@@ -174,7 +174,7 @@ Public Class ConfigurationTests
                            Assert.Equal({R.ConnessoaZSG, R.ReadOk}, w.Messages.Select(Function(m) m.Split(":"c)(0).Trim()))
                            Assert.Equal({1, 0, 1, 5, 2, 1, 1}, {f.ComboBoxOut1Type.SelectedIndex, f.ComboBoxOut2Type.SelectedIndex, f.ComboBoxOut3Type.SelectedIndex, f.ComboBoxNewBaud.SelectedIndex, f.ComboBoxNewParity.SelectedIndex, f.ComboBoxModbusDelayResponse.SelectedIndex, f.ComboBoxFailMode.SelectedIndex})
                            Assert.Equal({-2D, 8D, 0D, 16D, 0D, 5D}, {f.InizioScalaOut1.Value, f.FineScalaOut1.Value, f.InizioScalaOut2.Value, f.FineScalaOut2.Value, f.InizioScalaOut3.Value, f.FineScalaOut3.Value})
-                           Assert.Equal({4D, 9D, -2D, 10D, 2.5D}, {f.NumericUpDownTimeoutComunicazione.Value, f.NumericUpDownModbusNewAddr.Value, f.NumericUpDownSafety_val1.Value, f.NumericUpDownSafety_val2.Value, f.NumericUpDownSafety_val3.Value})
+                           Assert.Equal({3.5D, 9D, -2D, 10D, 2.5D}, {f.NumericUpDownTimeoutComunicazione.Value, f.NumericUpDownModbusNewAddr.Value, f.NumericUpDownSafety_val1.Value, f.NumericUpDownSafety_val2.Value, f.NumericUpDownSafety_val3.Value})
                            Assert.Equal(51904, d.Registers(8, 1)(0))
                            w.Click(f.btnSendStrum)
                            Assert.Equal(R.SendOk, w.Messages.Last())

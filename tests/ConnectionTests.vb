@@ -53,7 +53,8 @@ Public Class ConnectionTests
 
     <Fact>
     Public Sub ManualConnectionConnectsOnlyWithTheModulesSettings()
-        Using d As New Device("7")
+        ' Identity 15 in the high byte, 200 in the low byte.
+        Using d As New Device("7", "0=4040")
             Wizard.Run(Sub(w)
                            w.ToManualConnection()
                            w.ConnectManually(8)
