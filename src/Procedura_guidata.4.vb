@@ -569,13 +569,8 @@ Partial Public Class Procedura_guidata
             Dim reply(1) As Integer
 
             reply = mRtu.Read_Holding_Registers(3, 1)
-            If reply.Length = 0 Then
-                ' Polling waits while the message is shown, so it is not shown again on each tick.
-                Timer4.Stop()
-                rcvModbusError(Nothing)
-                Timer4.Start()
-                Exit Sub
-            End If
+            ' Polling waits while the message is shown, so it is not shown again on each tick.
+            If reply.Length = 0 Then Timer4.Stop() : rcvModbusError(Nothing) : Timer4.Start() : Exit Sub
 
             pBarReading.Value = 25
             'se il dispositivo si è resettato lo rileggo (situazione di sicurezza)
@@ -594,13 +589,7 @@ Partial Public Class Procedura_guidata
             ' This uses the same layout as receiveModbus. The branch labelled V reads registers
             ' 11–16 and the branch labelled mA reads registers 17–22.
             reply2 = mRtu.Read_Holding_Registers(11, 12)
-            If reply2.Length = 0 Then
-                ' Polling waits while the message is shown, so it is not shown again on each tick.
-                Timer4.Stop()
-                rcvModbusError(Nothing)
-                Timer4.Start()
-                Exit Sub
-            End If
+            If reply2.Length = 0 Then Timer4.Stop() : rcvModbusError(Nothing) : Timer4.Start() : Exit Sub
             reply2(0) = Converti_Integer16_To_Integer(reply2(0))
             reply2(1) = Converti_Integer16_To_Integer(reply2(1))
             reply2(2) = Converti_Integer16_To_Integer(reply2(2))
