@@ -103,7 +103,7 @@ Partial Public Class Procedura_guidata
             Dim baud As String
             baud = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
             ' Each baud item must hold the rate followed by a space, so "9600 baud" gives "9600".
-            ' Without a space, Substring throws and the Catch below only closes the port.
+            ' Without a space, Substring throws and the Catch below closes the port and shows the error.
             baud = baud.Substring(0, baud.IndexOf(" "))
 
             'variabile di supporto parità
