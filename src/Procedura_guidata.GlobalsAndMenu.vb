@@ -138,7 +138,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
 
         ' All three timers stop so no search, port refresh or polling keeps running once the
         ' wizard is back at step 1.

@@ -15,25 +15,25 @@ Partial Public Class Procedura_guidata
             If mCom.Serial_isOpen Then mCom.Serial_Close()
 
             'inizializzo seriale e rtu
-            Dim b As String = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
+            Dim baud As String = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
             ' Baud items must start with the numeric rate followed by a space. For example, "19200
             ' baud" gives "19200". An item with no space makes Substring throw, and the Catch
             ' below handles it.
-            b = b.Substring(0, b.IndexOf(" "))
+            baud = baud.Substring(0, baud.IndexOf(" "))
 
-            Dim p As Parity
+            Dim par As Parity
             ' Parity index 0 maps to None, 2 to Even, and anything else to Odd.
             If cmbModbusParity.SelectedIndex = 0 Then
-                p = Parity.None
+                par = Parity.None
             Else
                 If cmbModbusParity.SelectedIndex = 2 Then
-                    p = Parity.Even
+                    par = Parity.Even
                 Else
-                    p = Parity.Odd
+                    par = Parity.Odd
                 End If
             End If
 
-            mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(b, Integer), p, 8, StopBits.One, 300, Handshake.None)
+            mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(baud, Integer), par, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = CInt(numModbusAddr.Value)
@@ -272,21 +272,21 @@ Partial Public Class Procedura_guidata
             If mCom.Serial_isOpen Then mCom.Serial_Close()
 
             'inizializzo seriale e rtu
-            Dim b As String = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
-            b = b.Substring(0, b.IndexOf(" "))
+            Dim baud As String = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
+            baud = baud.Substring(0, baud.IndexOf(" "))
 
-            Dim p As Parity
+            Dim par As Parity
             If cmbModbusParity.SelectedIndex = 0 Then
-                p = Parity.None
+                par = Parity.None
             Else
                 If cmbModbusParity.SelectedIndex = 2 Then
-                    p = Parity.Even
+                    par = Parity.Even
                 Else
-                    p = Parity.Odd
+                    par = Parity.Odd
                 End If
             End If
 
-            mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(b, Integer), p, 8, StopBits.One, 300, Handshake.None)
+            mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(baud, Integer), par, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = CInt(numModbusAddr.Value)
@@ -532,27 +532,27 @@ Partial Public Class Procedura_guidata
         Try
             'controllo se il dispositivo è ancora connesso
 
-            Dim b As String = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
-            b = b.Substring(0, b.IndexOf(" "))
+            Dim baud As String = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
+            baud = baud.Substring(0, baud.IndexOf(" "))
 
-            Dim p As Parity
+            Dim par As Parity
             If cmbModbusParity.SelectedIndex = 0 Then
-                p = Parity.None
+                par = Parity.None
             Else
                 If cmbModbusParity.SelectedIndex = 2 Then
-                    p = Parity.Even
+                    par = Parity.Even
                 Else
-                    p = Parity.Odd
+                    par = Parity.Odd
                 End If
             End If
 
-            mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(b, Integer), p, 8, StopBits.One, 300, Handshake.None)
+            mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(baud, Integer), par, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = CInt(numModbusAddr.Value)
             mRtu.Timeout = 1000
 
-            If checkConnected(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(b, Integer), CInt(p), CInt(numModbusAddr.Value)) = False Then
+            If checkConnected(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(baud, Integer), CInt(par), CInt(numModbusAddr.Value)) = False Then
                 Timer4.Stop()
                 visualizzaMsg(My.Resources.CambioParModbus)
                 txtStato.Text = My.Resources.StNonConnesso
@@ -585,23 +585,23 @@ Partial Public Class Procedura_guidata
             End If
 
             'Scale Uscite
-            Dim reply2(12) As Integer
+            Dim scales(12) As Integer
             ' This uses the same layout as receiveModbus. The branch labelled V reads registers
             ' 11–16 and the branch labelled mA reads registers 17–22.
-            reply2 = mRtu.Read_Holding_Registers(11, 12)
-            If reply2.Length = 0 Then Timer4.Stop() : rcvModbusError(Nothing) : Timer4.Start() : Exit Sub
-            reply2(0) = Converti_Integer16_To_Integer(reply2(0))
-            reply2(1) = Converti_Integer16_To_Integer(reply2(1))
-            reply2(2) = Converti_Integer16_To_Integer(reply2(2))
-            reply2(3) = Converti_Integer16_To_Integer(reply2(3))
-            reply2(4) = Converti_Integer16_To_Integer(reply2(4))
-            reply2(5) = Converti_Integer16_To_Integer(reply2(5))
-            reply2(6) = Converti_Integer16_To_Integer(reply2(6))
-            reply2(7) = Converti_Integer16_To_Integer(reply2(7))
-            reply2(8) = Converti_Integer16_To_Integer(reply2(8))
-            reply2(9) = Converti_Integer16_To_Integer(reply2(9))
-            reply2(10) = Converti_Integer16_To_Integer(reply2(10))
-            reply2(11) = Converti_Integer16_To_Integer(reply2(11))
+            scales = mRtu.Read_Holding_Registers(11, 12)
+            If scales.Length = 0 Then Timer4.Stop() : rcvModbusError(Nothing) : Timer4.Start() : Exit Sub
+            scales(0) = Converti_Integer16_To_Integer(scales(0))
+            scales(1) = Converti_Integer16_To_Integer(scales(1))
+            scales(2) = Converti_Integer16_To_Integer(scales(2))
+            scales(3) = Converti_Integer16_To_Integer(scales(3))
+            scales(4) = Converti_Integer16_To_Integer(scales(4))
+            scales(5) = Converti_Integer16_To_Integer(scales(5))
+            scales(6) = Converti_Integer16_To_Integer(scales(6))
+            scales(7) = Converti_Integer16_To_Integer(scales(7))
+            scales(8) = Converti_Integer16_To_Integer(scales(8))
+            scales(9) = Converti_Integer16_To_Integer(scales(9))
+            scales(10) = Converti_Integer16_To_Integer(scales(10))
+            scales(11) = Converti_Integer16_To_Integer(scales(11))
 
             pBarReading.Value = 50
             Dim reply_b(1) As Byte
@@ -613,8 +613,8 @@ Partial Public Class Procedura_guidata
             Dim valUscita As Decimal
 
             If is_current(0) = False Then
-                c = CType(reply2(0) / 1000, Decimal)
-                d = CType(reply2(1) / 1000, Decimal)
+                c = CType(scales(0) / 1000, Decimal)
+                d = CType(scales(1) / 1000, Decimal)
                 CambiaValore_LimitiScala(InizioScalaOut1, c, False)
                 CambiaValore_LimitiScala(FineScalaOut1, d, False)
                 TextBoxOut1Type.Text = InizioScalaOut1.Text + " V - " + FineScalaOut1.Text + " V"
@@ -623,8 +623,8 @@ Partial Public Class Procedura_guidata
                 valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut1.Value, FineScalaOut1.Value)
                 TextBoxOutValue1.Text = valUscita.ToString + " V"
             Else
-                c = CType(reply2(6) / 1000, Decimal)
-                d = CType(reply2(7) / 1000, Decimal)
+                c = CType(scales(6) / 1000, Decimal)
+                d = CType(scales(7) / 1000, Decimal)
                 CambiaValore_LimitiScala(InizioScalaOut1, c, True)
                 CambiaValore_LimitiScala(FineScalaOut1, d, True)
                 TextBoxOut1Type.Text = InizioScalaOut1.Text + " mA - " + FineScalaOut1.Text + " mA"
@@ -635,8 +635,8 @@ Partial Public Class Procedura_guidata
             End If
 
             If is_current(1) = False Then
-                c = CType(reply2(2) / 1000, Decimal)
-                d = CType(reply2(3) / 1000, Decimal)
+                c = CType(scales(2) / 1000, Decimal)
+                d = CType(scales(3) / 1000, Decimal)
                 CambiaValore_LimitiScala(InizioScalaOut2, c, False)
                 CambiaValore_LimitiScala(FineScalaOut2, d, False)
                 TextBoxOut2Type.Text = InizioScalaOut2.Text + " V - " + FineScalaOut2.Text + " V"
@@ -645,8 +645,8 @@ Partial Public Class Procedura_guidata
                 valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut2.Value, FineScalaOut2.Value)
                 TextBoxOutValue2.Text = valUscita.ToString + " V"
             Else
-                c = CType(reply2(8) / 1000, Decimal)
-                d = CType(reply2(9) / 1000, Decimal)
+                c = CType(scales(8) / 1000, Decimal)
+                d = CType(scales(9) / 1000, Decimal)
                 CambiaValore_LimitiScala(InizioScalaOut2, c, True)
                 CambiaValore_LimitiScala(FineScalaOut2, d, True)
                 TextBoxOut2Type.Text = InizioScalaOut2.Text + " mA - " + FineScalaOut2.Text + " mA"
@@ -657,8 +657,8 @@ Partial Public Class Procedura_guidata
             End If
 
             If is_current(2) = False Then
-                c = CType(reply2(4) / 1000, Decimal)
-                d = CType(reply2(5) / 1000, Decimal)
+                c = CType(scales(4) / 1000, Decimal)
+                d = CType(scales(5) / 1000, Decimal)
                 CambiaValore_LimitiScala(InizioScalaOut3, c, False)
                 CambiaValore_LimitiScala(FineScalaOut3, d, False)
                 TextBoxOut3Type.Text = InizioScalaOut3.Text + " V - " + FineScalaOut3.Text + " V"
@@ -667,8 +667,8 @@ Partial Public Class Procedura_guidata
                 valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut3.Value, FineScalaOut3.Value)
                 TextBoxOutValue3.Text = valUscita.ToString + " V"
             Else
-                c = CType(reply2(10) / 1000, Decimal)
-                d = CType(reply2(11) / 1000, Decimal)
+                c = CType(scales(10) / 1000, Decimal)
+                d = CType(scales(11) / 1000, Decimal)
                 CambiaValore_LimitiScala(InizioScalaOut3, c, True)
                 CambiaValore_LimitiScala(FineScalaOut3, d, True)
                 TextBoxOut3Type.Text = InizioScalaOut3.Text + " mA - " + FineScalaOut3.Text + " mA"

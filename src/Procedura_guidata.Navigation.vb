@@ -145,19 +145,19 @@ Partial Public Class Procedura_guidata
             Try
                 'devo verificare se è connesso e con quale baudrate
                 lastBaudRateIndex = cmbModbusBaud.SelectedIndex
-                Dim stmp = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
+                Dim baud = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
                 ' The item text must hold the rate and then a space. Without a space, IndexOf
                 ' returns -1, Substring throws, and the Catch below reports not connected.
-                stmp = stmp.Substring(0, stmp.IndexOf(" "))
-                If checkConnected(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(stmp, Integer), cmbModbusParity.SelectedIndex, numModbusAddr.Value) Then
+                baud = baud.Substring(0, baud.IndexOf(" "))
+                If checkConnected(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(baud, Integer), cmbModbusParity.SelectedIndex, numModbusAddr.Value) Then
                     'verifica fw e release
-                    If check_fw_rel(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(stmp, Integer), cmbModbusParity.SelectedIndex, numModbusAddr.Value) Then
+                    If check_fw_rel(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(baud, Integer), cmbModbusParity.SelectedIndex, numModbusAddr.Value) Then
                         Timer2.Stop()
                         stato = 7
                         btnAvanti.Enabled = False
                         btnIndietro.Enabled = True
                         visualizzaMsg(My.Resources.ConnessoaZSG + " : " + cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) +
-                                          " Baud : " + stmp + " Parity : " + cmbModbusParity.SelectedItem)
+                                          " Baud : " + baud + " Parity : " + cmbModbusParity.SelectedItem)
                         showStatoConnesso()
                     Else
                         visualizzaMsg(My.Resources.FwError)
@@ -252,11 +252,11 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
     Private Sub GetPesoNoto()
-        Dim stmp As String
+        Dim baud As String
         Dim par As Parity
         If (mCom.Serial_isOpen) Then mCom.Serial_Close()
-        stmp = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
-        stmp = stmp.Substring(0, stmp.IndexOf(" "))
+        baud = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
+        baud = baud.Substring(0, baud.IndexOf(" "))
         ' Combo order is None, Odd, Even: index 0 gives None, 2 gives Even, and any other index
         ' gives Odd. checkConnected and check_fw_rel use the same mapping.
         If (cmbModbusParity.SelectedIndex = 0) Then
@@ -268,7 +268,7 @@ Partial Public Class Procedura_guidata
         End If
         ' Opens the port with the settings currently chosen in the combos and the address box,
         ' then reads the two registers starting at 47 with 3 retries and a 1000 ms timeout.
-        mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(stmp, Integer), par, 8, StopBits.One, 300, Handshake.None)
+        mCom.Serial_Open(CType(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), String), CType(baud, Integer), par, 8, StopBits.One, 300, Handshake.None)
         mRtu.Modbus_setSerial(mCom)
         mRtu.nRetry = 3
         mRtu.Address = numModbusAddr.Value
@@ -574,18 +574,18 @@ Partial Public Class Procedura_guidata
         'recupero dall'array la prima cosa che va testata
         Dim valore As String
         valore = ra_values(ra_index)
-        Dim s As String
+        Dim campo As String
         Dim baudstr As String
-        Dim baudint As Integer
-        s = valore.Substring(0, valore.IndexOf(","))
-        baudint = Integer.Parse(s)
+        Dim baudindex As Integer
+        campo = valore.Substring(0, valore.IndexOf(","))
+        baudindex = Integer.Parse(campo)
         valore = valore.Substring(valore.IndexOf(",") + 1)
         ' The combo item text must start with the rate followed by a space. Only the part before
         ' the space is used as the baud rate.
-        baudstr = CType(cmbModbusBaud.Items(Integer.Parse(s)), String)
+        baudstr = CType(cmbModbusBaud.Items(baudindex), String)
         baudstr = baudstr.Substring(0, baudstr.IndexOf(" "))
         'tipo connessione
-        s = valore.Substring(0, valore.IndexOf(","))
+        campo = valore.Substring(0, valore.IndexOf(","))
         valore = valore.Substring(valore.IndexOf(",") + 1)
         Dim addrstart As String
         Dim addrstop As String
@@ -599,20 +599,18 @@ Partial Public Class Procedura_guidata
             ra_newAddr = True
         End If
         'tento la connessione
-        If checkConnected(ricautComs(ricautIndCom), CType(baudstr, Integer), CType(s, Integer), ra_addr) Then
+        If checkConnected(ricautComs(ricautIndCom), CType(baudstr, Integer), CType(campo, Integer), ra_addr) Then
             'verifica fw e release
             'il controllo di fw serve perchè l'indirizzo 0 di device non aggiornati causerebbe problemi
-            If check_fw_rel(ricautComs(ricautIndCom), CType(baudstr, Integer), CType(s, Integer), ra_addr) Then
+            If check_fw_rel(ricautComs(ricautIndCom), CType(baudstr, Integer), CType(campo, Integer), ra_addr) Then
                 Timer2.Stop()
                 cmbModbusCom.Items.Clear()
                 cmbModbusCom.Items.AddRange(ricautComs)
                 ' ricautIndCom indexes the sorted ricautComs, so the combo must be filled from
                 ' that same array for the index to select the port that answered.
                 cmbModbusCom.SelectedIndex = ricautIndCom
-                ' baudint is the first field of the entry, an index into cmbModbusBaud, so it
-                ' selects the combo item directly.
-                cmbModbusBaud.SelectedIndex = baudint
-                cmbModbusParity.SelectedIndex = CType(s, Integer)
+                cmbModbusBaud.SelectedIndex = baudindex
+                cmbModbusParity.SelectedIndex = CType(campo, Integer)
                 numModbusAddr.Value = ra_addr
                 stato = 7 'vai alla regolazione
                 btnIndietro.Enabled = True

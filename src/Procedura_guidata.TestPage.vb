@@ -145,18 +145,18 @@ Partial Public Class Procedura_guidata
             Me.pBarReading.Value = 0
 
             'blocca il reset 
-            Dim WriteBits(1) As Integer
-            WriteBits = mRtu.Read_Holding_Registers(3, 1)
-            If WriteBits.Length = 0 Then
+            Dim reg3(1) As Integer
+            reg3 = mRtu.Read_Holding_Registers(3, 1)
+            If reg3.Length = 0 Then
                 rcvModbusError(Nothing)
                 Exit Sub
             End If
 
-            Dim buf(1) As Byte
+            Dim reply(1) As Byte
             ' Read-modify-write of register 3: the value just read is ORed with &H1000, so only
             ' bit 12 is set and all other bits are kept. For example, &H0005 becomes &H1005.
-            buf = mRtu.Write_Single_Register(3, WriteBits(0) Or &H1000)
-            If buf.Length = 0 Then
+            reply = mRtu.Write_Single_Register(3, reg3(0) Or &H1000)
+            If reply.Length = 0 Then
                 sendModbusError(Nothing, True)
                 Exit Sub
             End If
