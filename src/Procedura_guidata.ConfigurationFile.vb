@@ -236,8 +236,6 @@ Partial Public Class Procedura_guidata
         Dim stringa As String
         Dim parityBit As Parity
         Dim val() As Integer
-        Dim cmd() As Byte    ' Buffer di trasmissione
-        Dim chiamata_sconosciuta As Boolean = True
 
         Try
             ' An already open port is closed so it can be reopened with the baud rate, parity and
@@ -252,7 +250,7 @@ Partial Public Class Procedura_guidata
                 parityBit = Parity.None
             ElseIf Me.cmbModbusParity.SelectedIndex = 2 Then 'EVEN
                 parityBit = Parity.Even
-            Else    'discorso 2 stopBits
+            Else
                 parityBit = Parity.Odd
             End If
             mCom.Serial_Open(CType(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), String), CInt(stringa), parityBit, 8, StopBits.One, 300, Handshake.None)
@@ -263,7 +261,6 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 3
             mRtu.Address = Me.numModbusAddr.Value
             mRtu.Timeout = 1000
-            ReDim cmd(0)
 
             'leggi in blocco a partire da 68
             ReDim val(3)
@@ -373,7 +370,7 @@ Partial Public Class Procedura_guidata
             mCom.Serial_Close()
 
         Catch ex As Exception
-            Me.sendModbusError(ex, chiamata_sconosciuta)
+            Me.sendModbusError(ex, True)
         End Try
 
         ' These steps run even when the Try block failed, so the wizard always moves to step 10

@@ -313,14 +313,9 @@ Partial Public Class Procedura_guidata
         mRtu.Address = Convert.ToInt32(numModbusAddr.Value)
         mRtu.Timeout = 1000
 
-        Dim myFrame() As Int32 = {}
-        Dim myBytes() As Byte = {}
-
-        Dim myreg(0) As Int32
-        myreg(0) = 49594
         ' GetTareRAM, GetTareFLASH and GetFullScaleFLASH differ only in the value written to
         ' register 67.
-        Call mRtu.Write_Single_Register(67, myreg(0))
+        Call mRtu.Write_Single_Register(67, 49594)
 
     End Sub
 
@@ -344,12 +339,7 @@ Partial Public Class Procedura_guidata
         mRtu.Address = Convert.ToInt32(numModbusAddr.Value)
         mRtu.Timeout = 1000
 
-        Dim myFrame() As Int32 = {}
-        Dim myBytes() As Byte = {}
-
-        Dim myreg(0) As Int32
-        myreg(0) = 49914
-        Call mRtu.Write_Single_Register(67, myreg(0))
+        Call mRtu.Write_Single_Register(67, 49914)
 
 
     End Sub
@@ -376,12 +366,7 @@ Partial Public Class Procedura_guidata
         mRtu.Address = Convert.ToInt32(numModbusAddr.Value)
         mRtu.Timeout = 1000
 
-        Dim myFrame() As Int32 = {}
-        Dim myBytes() As Byte = {}
-
-        Dim myreg(0) As Int32
-        myreg(0) = 50700
-        Call mRtu.Write_Single_Register(67, myreg(0))
+        Call mRtu.Write_Single_Register(67, 50700)
 
     End Sub
 
@@ -405,9 +390,6 @@ Partial Public Class Procedura_guidata
         mRtu.nRetry = 3
         mRtu.Address = Convert.ToInt32(numModbusAddr.Value)
         mRtu.Timeout = 1000
-
-        Dim myFrame() As Int32 = {}
-        Dim myBytes() As Byte = {}
 
         ' myreg(2) declares three elements, all zero. The call writes a count of 2 starting at
         ' register 47.

@@ -40,7 +40,6 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 1000
 
             Dim reply(-1) As Integer
-            Dim replyb(-1) As Byte
 
             pBar1.Value = 0
 
@@ -59,8 +58,6 @@ Partial Public Class Procedura_guidata
             'Timeout
             pBar1.Value = 12
 
-            ReDim reply(1)
-
             ' Register 2 holds the timeout in tenths. For example, 1.5 is sent as 15.
             reply(0) = NumericUpDownTimeoutComunicazione.Value * 10
 
@@ -68,7 +65,6 @@ Partial Public Class Procedura_guidata
 
             'Ritardo di risposta
             pBar1.Value = 24
-            ReDim reply(1)
 
             ' Register 3 is rebuilt from zero, so any bit not set below is cleared on the device.
             reply(0) = 0
@@ -203,7 +199,7 @@ Partial Public Class Procedura_guidata
             b(0) = CType(reply(ind + 1) Mod 256, Byte)
             b(3) = CType(reply(ind) \ 256, Byte)
             b(2) = CType(reply(ind) Mod 256, Byte)
-            Return CType(BitConverter.ToSingle(b, 0), Single)
+            Return BitConverter.ToSingle(b, 0)
         Else
             Return 0
         End If
@@ -218,7 +214,7 @@ Partial Public Class Procedura_guidata
 
         b = BitConverter.GetBytes(s)
         reply(ind + 1) = b(1) * 256 + b(0)
-        reply(ind + 0) = b(3) * 256 + b(2)
+        reply(ind) = b(3) * 256 + b(2)
 
     End Sub
 
@@ -290,14 +286,8 @@ Partial Public Class Procedura_guidata
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = CInt(numModbusAddr.Value)
-            mRtu.Timeout = 300
-
             Dim reply(-1) As Integer
             mRtu.Timeout = 600
-
-            Dim replyb(1) As Byte
-
-            Dim show As Boolean = True
 
             'Salvo sul dispositivo una marea di roba per vedere le quattro cose che mi servono per la configurazione
             If mRtu.Write_Single_Register(8, 51904).Length = 0 Then rcvModbusError(Nothing) : Return False
@@ -328,8 +318,6 @@ Partial Public Class Procedura_guidata
             AggiornaDip()
 
             'Scale Uscite
-            ReDim reply(12)
-
             ' reply(0..5) are registers 11–16 and reply(6..11) are registers 17–22. That matches
             ' the pairs written per type in sendModbus.
             reply = mRtu.Read_Holding_Registers(11, 12)
@@ -348,53 +336,37 @@ Partial Public Class Procedura_guidata
             reply(10) = Converti_Integer16_To_Integer(reply(10))
             reply(11) = Converti_Integer16_To_Integer(reply(11))
 
-            Dim c As Decimal
-            Dim d As Decimal
             If ComboBoxOut1Type.SelectedIndex = 1 Then
-                c = CType(reply(0) / 1000, Decimal)
-                d = CType(reply(1) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut1, c, False)
-                CambiaValore_LimitiScala(FineScalaOut1, d, False)
+                CambiaValore_LimitiScala(InizioScalaOut1, CDec(reply(0) / 1000), False)
+                CambiaValore_LimitiScala(FineScalaOut1, CDec(reply(1) / 1000), False)
             Else
-                c = CType(reply(6) / 1000, Decimal)
-                d = CType(reply(7) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut1, c, True)
-                CambiaValore_LimitiScala(FineScalaOut1, d, True)
+                CambiaValore_LimitiScala(InizioScalaOut1, CDec(reply(6) / 1000), True)
+                CambiaValore_LimitiScala(FineScalaOut1, CDec(reply(7) / 1000), True)
             End If
 
             If ComboBoxOut2Type.SelectedIndex = 1 Then
-                c = CType(reply(2) / 1000, Decimal)
-                d = CType(reply(3) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut2, c, False)
-                CambiaValore_LimitiScala(FineScalaOut2, d, False)
+                CambiaValore_LimitiScala(InizioScalaOut2, CDec(reply(2) / 1000), False)
+                CambiaValore_LimitiScala(FineScalaOut2, CDec(reply(3) / 1000), False)
             Else
-                c = CType(reply(8) / 1000, Decimal)
-                d = CType(reply(9) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut2, c, True)
-                CambiaValore_LimitiScala(FineScalaOut2, d, True)
+                CambiaValore_LimitiScala(InizioScalaOut2, CDec(reply(8) / 1000), True)
+                CambiaValore_LimitiScala(FineScalaOut2, CDec(reply(9) / 1000), True)
             End If
 
             If ComboBoxOut3Type.SelectedIndex = 1 Then
-                c = CType(reply(4) / 1000, Decimal)
-                d = CType(reply(5) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut3, c, False)
-                CambiaValore_LimitiScala(FineScalaOut3, d, False)
+                CambiaValore_LimitiScala(InizioScalaOut3, CDec(reply(4) / 1000), False)
+                CambiaValore_LimitiScala(FineScalaOut3, CDec(reply(5) / 1000), False)
             Else
-                c = CType(reply(10) / 1000, Decimal)
-                d = CType(reply(11) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut3, c, True)
-                CambiaValore_LimitiScala(FineScalaOut3, d, True)
+                CambiaValore_LimitiScala(InizioScalaOut3, CDec(reply(10) / 1000), True)
+                CambiaValore_LimitiScala(FineScalaOut3, CDec(reply(11) / 1000), True)
             End If
 
             'Timeout di comunicazione
-            ReDim reply(1)
             reply = mRtu.Read_Holding_Registers(2, 1)
             If reply.Length = 0 Then rcvModbusError(Nothing) : Return False
             ' Register 2 holds the timeout in tenths, so 15 reads back as 1.5.
             NumericUpDownTimeoutComunicazione.Value = CDec(reply(0) / 10)
 
             'Ritardo di risposta
-            ReDim reply(1)
             reply = mRtu.Read_Holding_Registers(3, 1)
             If reply.Length = 0 Then rcvModbusError(Nothing) : Return False
             If reply(0) And 4 Then
@@ -422,7 +394,6 @@ Partial Public Class Procedura_guidata
             End If
 
             'Indirizzo / baudrate
-            ReDim reply(1)
             reply = mRtu.Read_Holding_Registers(1, 1)
             If reply.Length = 0 Then rcvModbusError(Nothing) : Return False
             ' This splits register 1 the same way it is written in sendModbus. For example, 785
@@ -432,20 +403,15 @@ Partial Public Class Procedura_guidata
             NumericUpDownModbusNewAddr.Value = reply(0) And &HFF
 
             'Valori di sicurezza
-            ReDim reply(3)
             reply = mRtu.Read_Holding_Registers(68, 3)
             If reply.Length = 0 Then rcvModbusError(Nothing) : Return False
             ' Safe values come back in hundredths. For example, 65436 becomes -100 and then -1.00.
             reply(0) = Converti_Integer16_To_Integer(reply(0))
             reply(1) = Converti_Integer16_To_Integer(reply(1))
             reply(2) = Converti_Integer16_To_Integer(reply(2))
-            Dim ee As Decimal
-            ee = CDec(reply(0) / 100)
-            NumericUpDownSafety_val1.Value = ee
-            ee = CDec(reply(1) / 100)
-            NumericUpDownSafety_val2.Value = ee
-            ee = CDec(reply(2) / 100)
-            NumericUpDownSafety_val3.Value = ee
+            NumericUpDownSafety_val1.Value = CDec(reply(0) / 100)
+            NumericUpDownSafety_val2.Value = CDec(reply(1) / 100)
+            NumericUpDownSafety_val3.Value = CDec(reply(2) / 100)
 
             mCom.Serial_Close()
             ' The success message is always shown here, unlike sendModbus, which shows it only
@@ -557,7 +523,6 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.CambioParModbus)
                 txtStato.Text = My.Resources.StNonConnesso
                 stato = 1
-                txtStato.Text = My.Resources.StNonConnesso
                 btnAvanti.Enabled = False
                 btnIndietro.Enabled = False
                 nuovaTab()
@@ -566,9 +531,7 @@ Partial Public Class Procedura_guidata
 
             pBarReading.Value = 0
 
-            Dim reply(1) As Integer
-
-            reply = mRtu.Read_Holding_Registers(3, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(3, 1)
             ' Polling waits while the message is shown, so it is not shown again on each tick.
             If reply.Length = 0 Then Timer4.Stop() : rcvModbusError(Nothing) : Timer4.Start() : Exit Sub
 
@@ -585,10 +548,9 @@ Partial Public Class Procedura_guidata
             End If
 
             'Scale Uscite
-            Dim scales(12) As Integer
             ' This uses the same layout as receiveModbus. The branch labelled V reads registers
             ' 11–16 and the branch labelled mA reads registers 17–22.
-            scales = mRtu.Read_Holding_Registers(11, 12)
+            Dim scales() As Integer = mRtu.Read_Holding_Registers(11, 12)
             If scales.Length = 0 Then Timer4.Stop() : rcvModbusError(Nothing) : Timer4.Start() : Exit Sub
             scales(0) = Converti_Integer16_To_Integer(scales(0))
             scales(1) = Converti_Integer16_To_Integer(scales(1))
@@ -604,78 +566,48 @@ Partial Public Class Procedura_guidata
             scales(11) = Converti_Integer16_To_Integer(scales(11))
 
             pBarReading.Value = 50
-            Dim reply_b(1) As Byte
-
             mRtu.Timeout = 3000
 
-            Dim c As Decimal
-            Dim d As Decimal
-            Dim valUscita As Decimal
-
             If is_current(0) = False Then
-                c = CType(scales(0) / 1000, Decimal)
-                d = CType(scales(1) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut1, c, False)
-                CambiaValore_LimitiScala(FineScalaOut1, d, False)
+                CambiaValore_LimitiScala(InizioScalaOut1, CDec(scales(0) / 1000), False)
+                CambiaValore_LimitiScala(FineScalaOut1, CDec(scales(1) / 1000), False)
                 TextBoxOut1Type.Text = InizioScalaOut1.Text + " V - " + FineScalaOut1.Text + " V"
 
-                valUscita = NumericUpDownOut1Val.Value
-                valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut1.Value, FineScalaOut1.Value)
-                TextBoxOutValue1.Text = valUscita.ToString + " V"
+                TextBoxOutValue1.Text = CalcolaValoreUscita(NumericUpDownOut1Val.Value, InizioScalaOut1.Value, FineScalaOut1.Value).ToString + " V"
             Else
-                c = CType(scales(6) / 1000, Decimal)
-                d = CType(scales(7) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut1, c, True)
-                CambiaValore_LimitiScala(FineScalaOut1, d, True)
+                CambiaValore_LimitiScala(InizioScalaOut1, CDec(scales(6) / 1000), True)
+                CambiaValore_LimitiScala(FineScalaOut1, CDec(scales(7) / 1000), True)
                 TextBoxOut1Type.Text = InizioScalaOut1.Text + " mA - " + FineScalaOut1.Text + " mA"
 
-                valUscita = NumericUpDownOut1Val.Value
-                valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut1.Value, FineScalaOut1.Value)
-                TextBoxOutValue1.Text = valUscita.ToString + " mA"
+                TextBoxOutValue1.Text = CalcolaValoreUscita(NumericUpDownOut1Val.Value, InizioScalaOut1.Value, FineScalaOut1.Value).ToString + " mA"
             End If
 
             If is_current(1) = False Then
-                c = CType(scales(2) / 1000, Decimal)
-                d = CType(scales(3) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut2, c, False)
-                CambiaValore_LimitiScala(FineScalaOut2, d, False)
+                CambiaValore_LimitiScala(InizioScalaOut2, CDec(scales(2) / 1000), False)
+                CambiaValore_LimitiScala(FineScalaOut2, CDec(scales(3) / 1000), False)
                 TextBoxOut2Type.Text = InizioScalaOut2.Text + " V - " + FineScalaOut2.Text + " V"
 
-                valUscita = NumericUpDownOut2Val.Value
-                valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut2.Value, FineScalaOut2.Value)
-                TextBoxOutValue2.Text = valUscita.ToString + " V"
+                TextBoxOutValue2.Text = CalcolaValoreUscita(NumericUpDownOut2Val.Value, InizioScalaOut2.Value, FineScalaOut2.Value).ToString + " V"
             Else
-                c = CType(scales(8) / 1000, Decimal)
-                d = CType(scales(9) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut2, c, True)
-                CambiaValore_LimitiScala(FineScalaOut2, d, True)
+                CambiaValore_LimitiScala(InizioScalaOut2, CDec(scales(8) / 1000), True)
+                CambiaValore_LimitiScala(FineScalaOut2, CDec(scales(9) / 1000), True)
                 TextBoxOut2Type.Text = InizioScalaOut2.Text + " mA - " + FineScalaOut2.Text + " mA"
 
-                valUscita = NumericUpDownOut2Val.Value
-                valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut2.Value, FineScalaOut2.Value)
-                TextBoxOutValue2.Text = valUscita.ToString + " mA"
+                TextBoxOutValue2.Text = CalcolaValoreUscita(NumericUpDownOut2Val.Value, InizioScalaOut2.Value, FineScalaOut2.Value).ToString + " mA"
             End If
 
             If is_current(2) = False Then
-                c = CType(scales(4) / 1000, Decimal)
-                d = CType(scales(5) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut3, c, False)
-                CambiaValore_LimitiScala(FineScalaOut3, d, False)
+                CambiaValore_LimitiScala(InizioScalaOut3, CDec(scales(4) / 1000), False)
+                CambiaValore_LimitiScala(FineScalaOut3, CDec(scales(5) / 1000), False)
                 TextBoxOut3Type.Text = InizioScalaOut3.Text + " V - " + FineScalaOut3.Text + " V"
 
-                valUscita = NumericUpDownOut3Val.Value
-                valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut3.Value, FineScalaOut3.Value)
-                TextBoxOutValue3.Text = valUscita.ToString + " V"
+                TextBoxOutValue3.Text = CalcolaValoreUscita(NumericUpDownOut3Val.Value, InizioScalaOut3.Value, FineScalaOut3.Value).ToString + " V"
             Else
-                c = CType(scales(10) / 1000, Decimal)
-                d = CType(scales(11) / 1000, Decimal)
-                CambiaValore_LimitiScala(InizioScalaOut3, c, True)
-                CambiaValore_LimitiScala(FineScalaOut3, d, True)
+                CambiaValore_LimitiScala(InizioScalaOut3, CDec(scales(10) / 1000), True)
+                CambiaValore_LimitiScala(FineScalaOut3, CDec(scales(11) / 1000), True)
                 TextBoxOut3Type.Text = InizioScalaOut3.Text + " mA - " + FineScalaOut3.Text + " mA"
 
-                valUscita = NumericUpDownOut3Val.Value
-                valUscita = CalcolaValoreUscita(valUscita, InizioScalaOut3.Value, FineScalaOut3.Value)
-                TextBoxOutValue3.Text = valUscita.ToString + " mA"
+                TextBoxOutValue3.Text = CalcolaValoreUscita(NumericUpDownOut3Val.Value, InizioScalaOut3.Value, FineScalaOut3.Value).ToString + " mA"
             End If
 
             'Leggo situazione
@@ -683,12 +615,9 @@ Partial Public Class Procedura_guidata
 
             pBarReading.Value = 75
             'devo verificare che gli out non siano mai andati in fail
-            Dim reply4(1) As Integer
-
             ' Any nonzero value in register 7 turns the fail LED on.
-            reply4 = mRtu.Read_Holding_Registers(7, 1)
-
-            If (reply4(0)) <> 0 Then
+            Dim fail() As Integer = mRtu.Read_Holding_Registers(7, 1)
+            If fail(0) <> 0 Then
                 PictureBoxOutputsFail.BackgroundImage = My.Resources.led_acceso
             Else
                 PictureBoxOutputsFail.BackgroundImage = My.Resources.led_spento

@@ -273,9 +273,6 @@ Partial Public Class Procedura_guidata
         mRtu.nRetry = 3
         mRtu.Address = numModbusAddr.Value
         mRtu.Timeout = 1000
-        Dim memdatastring(-1) As Integer
-        Dim memdata(-1) As Byte
-        Dim reply(2) As Integer
         mRtu.Read_Holding_Registers(47, 2)
     End Sub
     Private Sub showStatoConnesso()
@@ -296,10 +293,8 @@ Partial Public Class Procedura_guidata
         TabControl1.TabPages(0).Text = ""
     End Sub
     Private Function ricercaOffline() As Boolean
-        Dim coms() As String
-        ReDim coms(-1)
         'ricerca porte seriali presenti
-        coms = mCom.Get_Serial
+        Dim coms() As String = mCom.Get_Serial
         Array.Sort(coms)
         Array.Reverse(coms)
         If (coms.Length > 0) Then
@@ -394,10 +389,9 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 1
             mRtu.Timeout = 300
             mRtu.Address = addr
-            Dim reply(-1) As Integer
             ' Register 0 is the identity check. The port is closed on every failure path, so the
             ' next probe starts from a closed port.
-            reply = mRtu.Read_Holding_Registers(0, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(0, 1)
             If (reply.Length = 1) AndAlso (reply(0) \ 256 = 15) Then
                 Return True
             Else
@@ -425,11 +419,10 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 3
             mRtu.Timeout = 800
             mRtu.Address = addr
-            Dim reply(-1) As Integer
             ' Register 10 holds the firmware value, and a device below 762 is rejected. fw is
             ' stored before the comparison, so it keeps the value read even when the device is
             ' rejected.
-            reply = mRtu.Read_Holding_Registers(10, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(10, 1)
             If (reply.Length = 1) Then
                 fw = reply(0)
                 If reply(0) < 762 Then

@@ -132,7 +132,6 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.CambioParModbus)
                 txtStato.Text = My.Resources.StNonConnesso
                 stato = 1
-                txtStato.Text = My.Resources.StNonConnesso
                 'lo sblocco avviene qui in modo definitivo eliminando lo sblocco dalla procedura nuovatab
                 'l'avanzamento e' possibile solo quando tutti i controlli sono OK
                 btnAvanti.Enabled = False
@@ -145,18 +144,15 @@ Partial Public Class Procedura_guidata
             Me.pBarReading.Value = 0
 
             'blocca il reset 
-            Dim reg3(1) As Integer
-            reg3 = mRtu.Read_Holding_Registers(3, 1)
+            Dim reg3() As Integer = mRtu.Read_Holding_Registers(3, 1)
             If reg3.Length = 0 Then
                 rcvModbusError(Nothing)
                 Exit Sub
             End If
 
-            Dim reply(1) As Byte
             ' Read-modify-write of register 3: the value just read is ORed with &H1000, so only
             ' bit 12 is set and all other bits are kept. For example, &H0005 becomes &H1005.
-            reply = mRtu.Write_Single_Register(3, reg3(0) Or &H1000)
-            If reply.Length = 0 Then
+            If mRtu.Write_Single_Register(3, reg3(0) Or &H1000).Length = 0 Then
                 sendModbusError(Nothing, True)
                 Exit Sub
             End If
@@ -198,7 +194,6 @@ Partial Public Class Procedura_guidata
     End Function
 
     Private Sub ButtonScriviOut1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonScriviOut1.Click
-        Dim WriteBits(1) As Byte
         Dim out As Integer
         ' The value is sent in hundredths, so 12.34 becomes 1234. The implicit Decimal to Integer
         ' conversion rounds halves to even, so 12.345 gives 1234.
@@ -208,35 +203,30 @@ Partial Public Class Procedura_guidata
 
         ' Output 1 goes to holding register 4, output 2 to register 5 and output 3 to register 6.
         ' An empty reply counts as a failed write.
-        WriteBits = mRtu.Write_Single_Register(4, out)
-        If WriteBits.Length = 0 Then
+        If mRtu.Write_Single_Register(4, out).Length = 0 Then
             sendModbusError(Nothing, True)
         End If
     End Sub
 
 
     Private Sub ButtonScriviOut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonScriviOut2.Click
-        Dim WriteBits(1) As Byte
         Dim out As Integer
         out = NumericUpDownOut2Val.Value * 100
 
         out = Int32_To_UnsignedShort(out)
 
-        WriteBits = mRtu.Write_Single_Register(5, out)
-        If WriteBits.Length = 0 Then
+        If mRtu.Write_Single_Register(5, out).Length = 0 Then
             sendModbusError(Nothing, True)
         End If
     End Sub
 
     Private Sub ButtonScriviOut3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonScriviOut3.Click
-        Dim WriteBits(1) As Byte
         Dim out As Integer
         out = NumericUpDownOut3Val.Value * 100
 
         out = Int32_To_UnsignedShort(out)
 
-        WriteBits = mRtu.Write_Single_Register(6, out)
-        If WriteBits.Length = 0 Then
+        If mRtu.Write_Single_Register(6, out).Length = 0 Then
             sendModbusError(Nothing, True)
         End If
     End Sub
