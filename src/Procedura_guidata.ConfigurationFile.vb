@@ -390,6 +390,6 @@ Partial Public Class Procedura_guidata
         reply(ind) = CInt(CLng(v) \ 65536)
         ' v is split into two 16-bit words, high word first. For example 70000 gives 1 at ind and
         ' 4464 at ind+1. reply must have room at ind+1.
-        reply(ind + 1) = CInt(Decimal.Remainder(CType(v, Decimal), CType(65536, Decimal)))
+        reply(ind + 1) = CInt(Decimal.Remainder(v, 65536D))
     End Sub
 End Class

@@ -38,9 +38,6 @@ Partial Public Class Procedura_guidata
     Private keyModBaud As String = "MODBUS BAUD"
     Private keyModParity As String = "MODBUS PARITY"
     Private keyModResponse As String = "MODBUS ANSWER DELAY RESPONSE"
-    ''' <summary>
-    ''' A bound of (3) gives indices 0 to 3, which is four elements.
-    ''' </summary>
     Private is_current(3) As Boolean
     Private defval(3) As Integer
 

@@ -29,10 +29,6 @@ Partial Public Class Procedura_guidata
 #End Region
 #Region "Variabili per autoricerca"
 
-    ''' <summary>
-    ''' Nothing until an array is assigned. Indexing past its last element throws
-    ''' IndexOutOfRangeException, so any index kept alongside it must stay below Length.
-    ''' </summary>
     Private ricautComs() As String
     Private ricautIndCom As Integer
     Private ricautBaud As Integer
@@ -58,10 +54,6 @@ Partial Public Class Procedura_guidata
 
 #End Region
 
-    ''' <summary>
-    ''' Nothing until a container is assigned. Any code that walks or disposes it must check for
-    ''' Nothing first.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents Label61 As System.Windows.Forms.Label
@@ -96,10 +88,6 @@ Partial Public Class Procedura_guidata
     Friend WithEvents LabelDIP3 As System.Windows.Forms.Label
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' Ticks on the UI thread. The gap between ticks is at least Interval milliseconds and grows by
-    ''' whatever time the previous handler took.
-    ''' </summary>
     Friend WithEvents TimerPauseTest As System.Windows.Forms.Timer
     Friend WithEvents Label80 As System.Windows.Forms.Label
     Friend WithEvents LabelDisclaimerUscite As System.Windows.Forms.Label
