@@ -14,7 +14,7 @@ Partial Public Class Procedura_guidata
     ''' Both are positions in the cmbModbusBaud list, not baud rates.
     ''' </summary>
     Dim defaultBaudRateIndex As Int32 = 4
-    Dim lastBaudRateIndex As Int32 = 4
+    Dim lastBaudRateIndex As Int32 = defaultBaudRateIndex
 
     'LETTURA MEMORIA FLASH (tarare)
     Private timer_flash As Integer
@@ -634,8 +634,7 @@ Partial Public Class Procedura_guidata
         Me.btnAvanti.Enabled = True
 
         Me.cmbModbusParity.SelectedIndex = 0
-        ' Either branch yields the value of lastBaudRateIndex.
-        Me.cmbModbusBaud.SelectedIndex = If(defaultBaudRateIndex = lastBaudRateIndex, defaultBaudRateIndex, lastBaudRateIndex)
+        Me.cmbModbusBaud.SelectedIndex = lastBaudRateIndex
 
         Timer2_action()
         Me.Timer2.Start()
