@@ -39,12 +39,11 @@ Partial Public Class Procedura_guidata
             mRtu.Address = CInt(numModbusAddr.Value)
             mRtu.Timeout = 1000
 
-            Dim reply(-1) As Integer
+            Dim reply(1) As Integer
 
             pBar1.Value = 0
 
             'Nuovo baude rate
-            ReDim reply(1)
 
             ' Register 1 packs the new baud index in the high byte and the new address in the low
             ' byte. For example, baud index 3 and address 17 give 3*256+17 = 785. An address above
@@ -286,14 +285,13 @@ Partial Public Class Procedura_guidata
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = CInt(numModbusAddr.Value)
-            Dim reply(-1) As Integer
             mRtu.Timeout = 600
 
             'Salvo sul dispositivo una marea di roba per vedere le quattro cose che mi servono per la configurazione
             If mRtu.Write_Single_Register(8, 51904).Length = 0 Then rcvModbusError(Nothing) : Return False
 
             'tipologia out (corrente o tensione)
-            reply = mRtu.Read_Holding_Registers(9, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(9, 1)
             If reply.Length = 0 Then rcvModbusError(Nothing) : Return False
             ' Bits &H100, &H200 and &H400 of register 9 give the type of outputs 1, 2 and 3. A set
             ' bit selects index 1.
